@@ -210,10 +210,10 @@ Public Class Form1Tests
     End Sub
 
     <Theory>
-    <InlineData(New Integer() {10, 15}, 6, 20)>
-    <InlineData(New Integer() {13}, 25, 0)>
-    <InlineData(New Integer() {12, 13}, 24, 0)>
-    Public Sub OpenRound_SkipsTilesClickedAwayAndStopsWhenNoneIsLeft(clicked As Integer(), ticks As Integer, lastHidden As Integer)
+    <InlineData(New Integer() {10, 15}, 6, 20, True)>
+    <InlineData(New Integer() {12}, 24, 13, False)>
+    <InlineData(New Integer() {12, 13}, 24, 0, False)>
+    Public Sub OpenRound_SkipsTilesClickedAwayAndStopsAfterTheLast(clicked As Integer(), ticks As Integer, lastHidden As Integer, running As Boolean)
         Dim form = Open()
         For Each i In clicked
             Raise(Tile(form, i), "OnClick", EventArgs.Empty)
@@ -222,14 +222,9 @@ Public Class Form1Tests
         For n = 1 To ticks - 1
             Tick(form.Timer1)
         Next
-        Dim before = Hidden(form)
+        Dim expected = Hidden(form).Concat({lastHidden}).Where(Function(i) i > 0).OrderBy(Function(i) i).ToArray()
         Tick(form.Timer1)
-        If lastHidden = 0 Then
-            Assert.False(form.Timer1.Enabled)
-            Assert.Equal(before, Hidden(form))
-            Assert.Equal(25, before.Length)
-        Else
-            Assert.Equal(before.Concat({lastHidden}).OrderBy(Function(i) i), Hidden(form))
-        End If
+        Assert.Equal(expected, Hidden(form))
+        Assert.Equal(running, form.Timer1.Enabled)
     End Sub
 End Class
