@@ -447,7 +447,7 @@ Public Class Form1
     Private Sub btnファイル選択_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnファイル選択.Click
 
         Dim ofd As New OpenFileDialog()
-        ofd.InitialDirectory = My.Settings.filepass
+        If My.Settings.filepass <> "" Then ofd.InitialDirectory = IO.Path.GetDirectoryName(My.Settings.filepass)
 
         ofd.FilterIndex = 2
 
@@ -467,15 +467,16 @@ Public Class Form1
             My.Settings.filepass = ofd.FileName
             My.Settings.Save()
 
-        End If
-        ' PictureBox1 uses Zoom, so any picture is scaled into the fixed 400 by 400 area that
-        ' axWmp also occupies.
-        If (CheckBox1.Checked) Then
-            PictureBox1.ImageLocation = ofd.FileName
+            ' PictureBox1 uses Zoom, so any picture is scaled into the fixed 400 by 400 area that
+            ' axWmp also occupies.
+            If (CheckBox1.Checked) Then
+                PictureBox1.ImageLocation = ofd.FileName
 
-        Else
-            axWmp.URL = ofd.FileName
+            Else
+                axWmp.URL = ofd.FileName
+            End If
         End If
+        ofd.Dispose()
 
     End Sub
     '動画再生ボタン

@@ -129,19 +129,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Photo_ShowsTheChosenImageAndSavesItsPath()
+    Public Sub Photo_ShowsTheChosenImageAndSavesItsPathAndACancelKeepsIt()
         Dim image = Path.Combine(folder, "photo.png")
         Using bitmap As New Bitmap(40, 30)
             bitmap.Save(image, Imaging.ImageFormat.Png)
         End Using
         Dim form = Open()
+        ChooseFile(form, Nothing)
+        Assert.Null(form.PictureBox1.Image)
         ChooseFile(form, image)
         Assert.Equal(New Size(40, 30), form.PictureBox1.Image.Size)
         Assert.Equal(PictureBoxSizeMode.Zoom, form.PictureBox1.SizeMode)
         My.Settings.Reload()
         Assert.Equal(image, My.Settings.filepass)
         ChooseFile(form, Nothing)
-        Assert.Null(form.PictureBox1.Image)
+        Assert.Equal(New Size(40, 30), form.PictureBox1.Image.Size)
     End Sub
 
     <Fact>
