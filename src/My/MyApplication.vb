@@ -50,6 +50,8 @@ Namespace My
                     JWDLG.Dispose()
                 End If
             End If
+            regkey1?.Close()
+            regkey2?.Close()
 
             ' Cleared whether or not the dialog showed.
             My.Settings.初回起動 = False
