@@ -640,15 +640,15 @@ Public Class Form1
             End Select
         Next
         For i = 1 To 25
-            ' row is i Mod 5, so row 1 marks the first tile of each grid row (1, 6, 11, 16, 21)
-            ' and row 0 marks the fifth. column is i \ 5, and it is 0 with row 1 only for tile 1.
-            ' For example, i = 11 gives column 2, row 1 and goes under tile 6, while i = 15 gives
-            ' row 0 and goes right of tile 14.
-            column = i \ 5
-            row = i Mod 5
-            Select Case row
+            ' column is i Mod 5, so column 1 marks the first tile of each grid row (1, 6, 11, 16,
+            ' 21) and column 0 marks the fifth. row is i \ 5, and it is 0 with column 1 only for
+            ' tile 1. For example, i = 11 gives row 2, column 1 and goes under tile 6, while i = 15
+            ' gives column 0 and goes right of tile 14.
+            row = i \ 5
+            column = i Mod 5
+            Select Case column
                 Case 1
-                    Select Case column
+                    Select Case row
                         Case 0
                             panels(i).Location = New Point(My.Settings.パネル１位置x, My.Settings.パネル１位置y)
                         Case Else
