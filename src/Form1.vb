@@ -495,9 +495,6 @@ Public Class Form1
         ' Resizes the tiles from the trackbars and lays them out from tile 1's current location,
         ' which stays fixed. Each trackbar step is 8 px, so a value of 6 gives 48 px.
         Dim sizeh, sizew As Integer
-        Dim piczx, piczy As Integer
-        piczx = TrackBar横.Value * 40
-        piczy = TrackBar縦.Value * 40
         sizew = TrackBar横.Value * 8
         sizeh = TrackBar縦.Value * 8
 
@@ -604,10 +601,7 @@ Public Class Form1
         ' Lays the grid out from the saved tile 1 position, whereas Button3_Click keeps tile 1
         ' where it is. The panels and tt arrays must already be filled.
         Dim sizeh As Integer, sizew As Integer
-        Dim piczx As Integer, piczy As Integer
         Dim row, column As Integer
-        piczx = TrackBar横.Value * 40   '背景は一辺を40で設定
-        piczy = TrackBar縦.Value * 40
         sizew = TrackBar横.Value * 8    'パネルは一辺を8で設定
         sizeh = TrackBar縦.Value * 8
         My.Settings.TrackBar縦 = TrackBar縦.Value

@@ -35,11 +35,6 @@ Namespace My
                     Return
             End Select
 
-            Dim hm As Boolean = False
-            Dim checked As Boolean = False
-
-        FirstRun:
-
             Dim regkey1 As Microsoft.Win32.RegistryKey = ClassesRoot.OpenSubKey("clsid\{B83FC273-3522-4CC6-92EC-75CC86678DA4}", False)
             Dim regkey2 As Microsoft.Win32.RegistryKey = ClassesRoot.OpenSubKey("clsid\{2ACECADE-0BC7-4c6f-95CF-A221CC161B52}", False)
             ' The dialog appears only if neither CLSID key exists.
